@@ -163,7 +163,7 @@ Public Partial Class Form1
             dev.QueryDevices.AnyType.Signal.in_LedBlink = True
             dev.QueryDevices.AnyType.Signal.in_SignalsCount = 3
             dev.QueryDevices.AnyType.Signal.in_SignalType = XID_DesignerLib.XID_eSignalTypes.x_eLed
-            dev.QueryDevices.AnyType.Signal.in_LedColor = XID_DesignerLib.XID_eLedColor.x_eLedYellow
+            dev.QueryDevices.AnyType.Signal.in_LedColor = XID_DesignerLib.XID_eLedColor.dnrLedColorYellow
 
             'execute command
             dev.QueryDevices.AnyType.Signal.do_Signal()

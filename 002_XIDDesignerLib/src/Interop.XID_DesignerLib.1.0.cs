@@ -1,5 +1,6 @@
 namespace XID_DesignerLib
 {
+    using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
     using System;
     
@@ -14,30 +15,39 @@ namespace XID_DesignerLib
     [ClassInterface(ClassInterfaceType.None)]
     public class XID_1C_AddInConnectionClass : IPropertyProfile, XID_1C_AddInConnection, IAsyncEvent, IStatusLine
     {
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void RemoteRead([In()] [MarshalAs(UnmanagedType.LPWStr)] string pszPropName, [MarshalAs(UnmanagedType.Struct)] out object pVar, [In()] [MarshalAs(UnmanagedType.Interface)] IErrorLog pErrorLog, [In()] uint varType, [In()] [MarshalAs(UnmanagedType.IUnknown)] object pUnkObj);
         
         /// <summary>
         /// `ref object` marshals as an in/out VARIANT, so the component may replace the value the
         /// caller passed in.
         /// </summary>
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void Write([In()] [MarshalAs(UnmanagedType.LPWStr)] string pszPropName, [In()] [MarshalAs(UnmanagedType.Struct)] ref object pVar);
         
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void RegisterProfileAs([MarshalAs(UnmanagedType.BStr)] string bstrProfileName);
         
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void SetEventBufferDepth(int lDepth);
         
         /// <summary>
         /// This writes through `ref` instead of returning a value, so callers must pass an
         /// initialized `int`, which the component overwrites.
         /// </summary>
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void GetEventBufferDepth(ref int plDepth);
         
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void ExternalEvent([MarshalAs(UnmanagedType.BStr)] string bstrSource, [MarshalAs(UnmanagedType.BStr)] string bstrMessage, [MarshalAs(UnmanagedType.BStr)] string bstrData);
         
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void CleanBuffer();
         
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void SetStatusLine([MarshalAs(UnmanagedType.BStr)] string bstrStatusLine);
         
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void ResetStatusLine();
     }
     
@@ -57,18 +67,22 @@ namespace XID_DesignerLib
         /// </summary>
         [DispId(0x60020003)]
         [TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void let_Readers([In()] [MarshalAs(UnmanagedType.Interface)] XID_DesignerLib.XID_DevicesList pVal);
         
         [DispId(0x60020006)]
         [TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void let_Tags([In()] [MarshalAs(UnmanagedType.Interface)] XID_DesignerLib.XID_TagsList pVal);
         
         [DispId(0x6002000B)]
         [TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void do_FullAnticollision();
         
         [DispId(0x6002000C)]
         [TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void do_ReadDataFromCards();
     }
     
@@ -85,35 +99,46 @@ namespace XID_DesignerLib
     public class XID_ControlXClass : IXID_ControlX, XID_ControlX, _IXID_ComplexFuncsEvents_Event, IInitDone
     {
         [DispId(0x60020006)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void SelectDevice([MarshalAs(UnmanagedType.Interface)] XID_DesignerLib.XID_Device Device);
         
         /// <summary>
         /// This links the device last passed to `SelectDevice`, so that call must come first.
         /// </summary>
         [DispId(0x60020007)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void LinkDevice();
         
         [DispId(0x60020008)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void UnlinkDevice();
         
         [DispId(0x60020009)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void LinkDevices([In()] [MarshalAs(UnmanagedType.Interface)] XID_DesignerLib.XID_DevicesList DevicesList);
         
         [DispId(0x6002000A)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void UnlinkAllDevices();
+        
+        [DispId(0x60020000)]
+        public virtual extern IXID_QueryDevices QueryDevices { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; }
         
         /// <summary>
         /// `IInitDone` lifecycle: call `Init` once with the host connection before other members,
         /// and call `Done` to release it.
         /// </summary>
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void Init([In()] [MarshalAs(UnmanagedType.IDispatch)] object pConnection);
         
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void Done();
         
         /// <summary>
         /// The array is passed both in and out, so the component may replace it and callers should
         /// read the array back after the call.
         /// </summary>
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void GetInfo([In()] [Out()] ref object[] pInfo);
     }
 
@@ -128,7 +153,17 @@ namespace XID_DesignerLib
         /// native instance.
         /// </summary>
         [DispId(0x8)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void CloneFrom([In()] [MarshalAs(UnmanagedType.Interface)] XID_DesignerLib.XID_Device Device);
+        
+        [DispId(0x1)]
+        public virtual extern string Model { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        
+        [DispId(0x2)]
+        public virtual extern string ID { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        
+        [DispId(0x3)]
+        public virtual extern string Port { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; }
     }
     
     [Guid("1CFF9CB1-AB0E-4B91-8251-E9E1CF83F314")]
@@ -138,9 +173,11 @@ namespace XID_DesignerLib
     public class XID_DevicesListClass : IXID_DevicesList, XID_DevicesList, System.Collections.IEnumerable
     {
         [DispId(1)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void Add([In()] [MarshalAs(UnmanagedType.Interface)] XID_DesignerLib.XID_Device Device);
         
         [DispId(0x60020001)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void AddDevicesList([In()] [MarshalAs(UnmanagedType.Interface)] XID_DesignerLib.XID_DevicesList DevicesList);
         
         /// <summary>
@@ -148,9 +185,11 @@ namespace XID_DesignerLib
         /// than 32767 entries.
         /// </summary>
         [DispId(0x60020002)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void Remove([In()] short Index);
         
         [DispId(0x60020003)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void CopyTo([In()] [MarshalAs(UnmanagedType.Interface)] XID_DesignerLib.XID_DevicesList DevicesList);
         
         /// <summary>
@@ -162,24 +201,36 @@ namespace XID_DesignerLib
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, Cust" +
             "omMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a" +
             "")]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern System.Collections.IEnumerator GetEnumerator();
         
         [DispId(3)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void GetReaders([In()] [MarshalAs(UnmanagedType.Interface)] XID_DesignerLib.XID_DevicesList pVal);
         
         [DispId(4)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void GetDevicesByClass([In()] [MarshalAs(UnmanagedType.Interface)] XID_DesignerLib.XID_DevicesList pVal, [In()] XID_DesignerLib.XID_eDeviceClass DeviceClass);
         
         [DispId(5)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void Clear();
         
         [DispId(6)]
         [TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)]
         [return: MarshalAs(UnmanagedType.Interface)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern XID_DesignerLib.XID_Device get_DeviceByLibIndex([In()] short iDev);
         
         [DispId(7)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern short get_GetDeviceIndex([In()] [MarshalAs(UnmanagedType.Interface)] XID_DesignerLib.XID_Device Device);
+        
+        [DispId(2)]
+        public virtual extern short Count { [MethodImpl(MethodImplOptions.InternalCall)] get; }
+        
+        [DispId(0)]
+        public virtual extern XID_DesignerLib.XID_Device this[[In()] short Index] { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; }
     }
     
     [ComImport()]
@@ -190,6 +241,7 @@ namespace XID_DesignerLib
     {
         [DispId(3)]
         [return: MarshalAs(UnmanagedType.BStr)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern string get_ManagerAddress([In()] short Index);
     }
 
@@ -205,9 +257,11 @@ namespace XID_DesignerLib
     public class XID_ManagerClass : IXID_Manager, XID_Manager, _IXID_ManagerEvents_Event, IXID_Task
     {
         [DispId(0x60020002)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void DetectDevices();
         
         [DispId(0x60020003)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void DetectVendorDevices([In()] [MarshalAs(UnmanagedType.BStr)] string Vendor);
         
         /// <summary>
@@ -215,16 +269,21 @@ namespace XID_DesignerLib
         /// `DetectVendorDevices` first so the list reflects current hardware.
         /// </summary>
         [DispId(0x60020004)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void GetDevices([MarshalAs(UnmanagedType.Interface)] XID_DesignerLib.XID_DevicesList piDevicesList);
         
         [DispId(2)]
         [TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void Initialize();
         
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void Start();
         
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void Pause();
         
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void Reset();
     }
     
@@ -238,6 +297,7 @@ namespace XID_DesignerLib
         /// The port is a signed `short`, so ports above 32767 cannot be passed as is.
         /// </summary>
         [DispId(1)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void AddAddress([MarshalAs(UnmanagedType.BStr)] string IP, short Port);
     }
     
@@ -248,30 +308,37 @@ namespace XID_DesignerLib
     {
         [DispId(0x60020015)]
         [TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void do_DetectAntennas();
         
         [DispId(0x60020016)]
         [TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void do_ResetRF();
         
         [DispId(0x60020017)]
         [TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void do_RF_ON();
         
         [DispId(0x60020018)]
         [TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void do_RF_OFF();
         
         [DispId(0x60020019)]
         [TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void do_GetKeysState();
         
         [DispId(0x6002001A)]
         [TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void do_SetSignalState();
         
         [DispId(0x6002001B)]
         [TypeLibFunc(TypeLibFuncFlags.FNonBrowsable)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void do_GetNoiseFactor();
     }
 
@@ -286,9 +353,11 @@ namespace XID_DesignerLib
         /// readers.
         /// </summary>
         [DispId(0x60020003)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void let_UsedReaders([In()] [MarshalAs(UnmanagedType.Interface)] XID_DesignerLib.XID_DevicesList pVal);
         
         [DispId(0x6002000A)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void StartSession();
         
         /// <summary>
@@ -296,6 +365,7 @@ namespace XID_DesignerLib
         /// immediately while the scan may still be running.
         /// </summary>
         [DispId(0x6002000B)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void PauseSession([In()] bool WaitForFullPause = true);
         
         /// <summary>
@@ -303,6 +373,7 @@ namespace XID_DesignerLib
         /// caller can tolerate an in-flight stop.
         /// </summary>
         [DispId(0x6002000C)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void ResetSession([In()] bool WaitForFullStop = true);
     }
     
@@ -317,10 +388,21 @@ namespace XID_DesignerLib
         /// cards it finds.
         /// </summary>
         [DispId(0x60020003)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void let_UsedReaders([In()] [MarshalAs(UnmanagedType.Interface)] XID_DesignerLib.XID_DevicesList pVal);
         
         [DispId(0x60020006)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void Execute([In()] [MarshalAs(UnmanagedType.Interface)] XID_DesignerLib.XID_TagsList newVal);
+        
+        [DispId(0x60020000)]
+        public virtual extern int ExpectedCardsCount { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In()] set; }
+        
+        [DispId(0x60020001)]
+        public virtual extern IXID_UseStandards ExpectedCardsStandards { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; }
+        
+        [DispId(0x60020003)]
+        public virtual extern XID_DesignerLib.XID_DevicesList UsedReaders { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In()] [param: MarshalAs(UnmanagedType.Interface)] set; }
     }
 
     [ComImport()]
@@ -330,6 +412,7 @@ namespace XID_DesignerLib
     public class XID_SRC_ReadDataClass : IXID_SRC_ReadData, XID_SRC_ReadData
     {
         [DispId(0x60020001)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void let_UsedReaders([In()] [MarshalAs(UnmanagedType.Interface)] XID_DesignerLib.XID_DevicesList pVal);
         
         /// <summary>
@@ -337,7 +420,14 @@ namespace XID_DesignerLib
         /// not defined here.
         /// </summary>
         [DispId(0x60020004)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void Execute([In()] [MarshalAs(UnmanagedType.Interface)] XID_DesignerLib.XID_TagsList newVal);
+        
+        [DispId(0x60020000)]
+        public virtual extern IXID_UseStandards ExpectedCardsStandards { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; }
+        
+        [DispId(0x60020001)]
+        public virtual extern XID_DesignerLib.XID_DevicesList UsedReaders { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In()] [param: MarshalAs(UnmanagedType.Interface)] set; }
     }
     
     [Guid("77474772-439C-4BE3-A961-F3C4583CC47D")]
@@ -347,6 +437,7 @@ namespace XID_DesignerLib
     public class XID_SRC_WriteDataClass : IXID_SRC_WriteData, XID_SRC_WriteData
     {
         [DispId(0x60020005)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void let_UsedReaders([In()] [MarshalAs(UnmanagedType.Interface)] XID_DesignerLib.XID_DevicesList pVal);
         
         /// <summary>
@@ -354,7 +445,17 @@ namespace XID_DesignerLib
         /// `UsedReaders`.
         /// </summary>
         [DispId(0x6002000A)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void Execute([In()] [MarshalAs(UnmanagedType.Interface)] XID_DesignerLib.XID_TagsList newVal);
+        
+        [DispId(0x60020000)]
+        public virtual extern IXID_UseStandards ExpectedCardsStandards { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; }
+        
+        [DispId(0x60020005)]
+        public virtual extern XID_DesignerLib.XID_DevicesList UsedReaders { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In()] [param: MarshalAs(UnmanagedType.Interface)] set; }
+        
+        [DispId(0x60020001)]
+        public virtual extern string AllDataAsTextString { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In()] [param: MarshalAs(UnmanagedType.BStr)] set; }
     }
 
     [ComSourceInterfaces("XID_DesignerLib._IXID_SimpleReadersControlEvents\0\0")]
@@ -369,21 +470,27 @@ namespace XID_DesignerLib
         /// `LinkReader` or `LinkReaders`.
         /// </summary>
         [DispId(0x60020008)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void LinkReader([In()] [MarshalAs(UnmanagedType.Interface)] XID_DesignerLib.XID_Device Reader);
         
         [DispId(0x60020009)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void LinkReaders([In()] [MarshalAs(UnmanagedType.Interface)] XID_DesignerLib.XID_DevicesList ReadersList);
         
         [DispId(0x6002000A)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void UnlinkReader([In()] [MarshalAs(UnmanagedType.Interface)] XID_DesignerLib.XID_Device Reader);
         
         [DispId(0x6002000B)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void UnlinkAllReaders();
         
         [DispId(0x6002000C)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void Beep([In()] [MarshalAs(UnmanagedType.Interface)] XID_DesignerLib.XID_Device Reader);
         
         [DispId(0x6002000D)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void Blink([In()] [MarshalAs(UnmanagedType.Interface)] XID_DesignerLib.XID_Device Reader);
         
         /// <summary>
@@ -391,15 +498,29 @@ namespace XID_DesignerLib
         /// vendor.
         /// </summary>
         [DispId(0x6002000E)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void DetectReaders([MarshalAs(UnmanagedType.Interface)] XID_DesignerLib.XID_DevicesList piDevicesList);
         
         [DispId(0x6002000F)]
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void DetectVendorReaders([MarshalAs(UnmanagedType.Interface)] XID_DesignerLib.XID_DevicesList piDevicesList, [MarshalAs(UnmanagedType.BStr)] string Vendor);
         
+        [DispId(0x60020000)]
+        public virtual extern XID_DesignerLib.XID_SRC_FindCards FindCards { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; }
+        
+        [DispId(0x60020001)]
+        public virtual extern XID_DesignerLib.XID_SRC_ReadData ReadData { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; }
+        
+        [DispId(0x60020002)]
+        public virtual extern XID_DesignerLib.XID_SRC_WriteData WriteData { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; }
+        
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void Init([In()] [MarshalAs(UnmanagedType.IDispatch)] object pConnection);
         
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void Done();
         
+        [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void GetInfo([In()] [Out()] ref object[] pInfo);
     }
 }

@@ -219,6 +219,38 @@ namespace XID_DesignerLib
         [DispId(0x60020006)]
         [MethodImpl(MethodImplOptions.InternalCall)]
         void Execute([In][MarshalAs(UnmanagedType.Interface)] XID_TagsList newVal);
+        /// <summary>
+        /// Execute stops adding tags once the list holds this many.
+        /// </summary>
+        [DispId(0x60020000)]
+        int ExpectedCardsCount
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [param: In]
+            set;
+        }
+        [DispId(0x60020001)]
+        IXID_UseStandards ExpectedCardsStandards
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [return: MarshalAs(UnmanagedType.Interface)]
+            get;
+        }
+        /// <summary>
+        /// Shares its DispId with let_UsedReaders: COM's get, let and set of one property.
+        /// </summary>
+        [DispId(0x60020003)]
+        XID_DevicesList UsedReaders
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [return: MarshalAs(UnmanagedType.Interface)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [param: In, MarshalAs(UnmanagedType.Interface)]
+            set;
+        }
     }
 
     [TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable)]
@@ -233,6 +265,26 @@ namespace XID_DesignerLib
         [DispId(0x60020004)]
         [MethodImpl(MethodImplOptions.InternalCall)]
         void Execute([In][MarshalAs(UnmanagedType.Interface)] XID_TagsList newVal);
+        [DispId(0x60020000)]
+        IXID_UseStandards ExpectedCardsStandards
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [return: MarshalAs(UnmanagedType.Interface)]
+            get;
+        }
+        /// <summary>
+        /// Shares its DispId with let_UsedReaders: COM's get, let and set of one property.
+        /// </summary>
+        [DispId(0x60020001)]
+        XID_DevicesList UsedReaders
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [return: MarshalAs(UnmanagedType.Interface)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [param: In, MarshalAs(UnmanagedType.Interface)]
+            set;
+        }
     }
 
     [Guid("36D69931-0BBE-4F4C-B177-8E79E180BE95")]
@@ -247,6 +299,39 @@ namespace XID_DesignerLib
         [DispId(0x6002000A)]
         [MethodImpl(MethodImplOptions.InternalCall)]
         void Execute([In][MarshalAs(UnmanagedType.Interface)] XID_TagsList newVal);
+        [DispId(0x60020000)]
+        IXID_UseStandards ExpectedCardsStandards
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [return: MarshalAs(UnmanagedType.Interface)]
+            get;
+        }
+        /// <summary>
+        /// Shares its DispId with let_UsedReaders: COM's get, let and set of one property.
+        /// </summary>
+        [DispId(0x60020005)]
+        XID_DevicesList UsedReaders
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [return: MarshalAs(UnmanagedType.Interface)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [param: In, MarshalAs(UnmanagedType.Interface)]
+            set;
+        }
+        /// <summary>
+        /// The text that Execute writes to each tag.
+        /// </summary>
+        [DispId(0x60020001)]
+        string AllDataAsTextString
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [param: In, MarshalAs(UnmanagedType.BStr)]
+            set;
+        }
     }
 
     [Guid("EC384E9C-5538-4B63-9958-C4FC0E7E30D0")]
@@ -290,6 +375,30 @@ namespace XID_DesignerLib
         [DispId(0x6002000F)]
         [MethodImpl(MethodImplOptions.InternalCall)]
         void DetectVendorReaders([MarshalAs(UnmanagedType.Interface)] XID_DevicesList piDevicesList, [MarshalAs(UnmanagedType.BStr)] string Vendor);
+        /// <summary>
+        /// The three tag tasks of this control; each works with the readers linked to it.
+        /// </summary>
+        [DispId(0x60020000)]
+        XID_SRC_FindCards FindCards
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [return: MarshalAs(UnmanagedType.Interface)]
+            get;
+        }
+        [DispId(0x60020001)]
+        XID_SRC_ReadData ReadData
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [return: MarshalAs(UnmanagedType.Interface)]
+            get;
+        }
+        [DispId(0x60020002)]
+        XID_SRC_WriteData WriteData
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [return: MarshalAs(UnmanagedType.Interface)]
+            get;
+        }
     }
 
     /// <summary>

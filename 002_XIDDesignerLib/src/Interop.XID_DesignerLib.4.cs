@@ -157,6 +157,30 @@ namespace XID_DesignerLib
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(6)]
         public virtual extern void CloneFrom([In()] [MarshalAs(UnmanagedType.Interface)] XID_Tag Tag);
+
+        [DispId(1)]
+        public virtual extern string TypeStr
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+        }
+
+        [DispId(2)]
+        public virtual extern string ID
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+        }
+
+        [DispId(3)]
+        public virtual extern string AllDataAsTextString
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+        }
     }
 
     /// <summary>
@@ -243,6 +267,21 @@ namespace XID_DesignerLib
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1610743824)]
         public virtual extern int get_GetTagIndex([In()] [MarshalAs(UnmanagedType.Interface)] XID_Tag Tag);
+
+        [DispId(2)]
+        public virtual extern int Count
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            get;
+        }
+
+        [DispId(0)]
+        public virtual extern XID_Tag this[[In()] int Index]
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [return: MarshalAs(UnmanagedType.Interface)]
+            get;
+        }
     }
 
     /// <summary>

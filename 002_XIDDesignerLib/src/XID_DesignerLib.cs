@@ -96,6 +96,24 @@ namespace XID_DesignerLib
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1610743824)]
         int get_GetTagIndex([In][MarshalAs(UnmanagedType.Interface)] XID_Tag Tag);
+
+        [DispId(2)]
+        int Count
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            get;
+        }
+
+        /// <summary>
+        /// The default property: the tag at a position of this list, from 0 to Count - 1.
+        /// </summary>
+        [DispId(0)]
+        XID_Tag this[[In] int Index]
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [return: MarshalAs(UnmanagedType.Interface)]
+            get;
+        }
     }
 
     [ComImport]
@@ -185,6 +203,16 @@ namespace XID_DesignerLib
 
         [DispId(1610678280)]
         bool UseISO14443B
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [param: In]
+            set;
+        }
+
+        [DispId(1610678282)]
+        bool UseEPC_G2C1UHF
         {
             [MethodImpl(MethodImplOptions.InternalCall)]
             get;
