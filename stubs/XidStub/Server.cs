@@ -49,8 +49,9 @@ namespace XidStub
             Do("DetectDevices", () => detected = Detect());
             Take("GetDevices", list =>
             {
-                Of<DevicesList>(list).Items.Clear();
-                Of<DevicesList>(list).Items.AddRange(detected);
+                var devices = Of<DevicesList>(list).Items;
+                devices.Clear();
+                devices.AddRange(detected);
             });
         }
 
