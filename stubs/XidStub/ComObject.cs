@@ -30,7 +30,7 @@ namespace XidStub
     class ComObject
     {
         const int E_NOTIMPL = unchecked((int)0x80004001);
-        protected const int DISP_E_BADINDEX = unchecked((int)0x8002000B);
+        const int DISP_E_BADINDEX = unchecked((int)0x8002000B);
 
         static readonly Dictionary<IntPtr, ComObject> made = new Dictionary<IntPtr, ComObject>();
         static readonly QueryInterface query = (IntPtr self, IntPtr iid, out IntPtr value) => { value = self; return 0; };
@@ -62,6 +62,13 @@ namespace XidStub
 
         public ComObject Text(string property, Func<string> get) =>
             Serve("get_" + property, new PointerOut((IntPtr self, out IntPtr value) => { value = Marshal.StringToBSTR(get()); return 0; }));
+
+        /// <summary>A list's Item: the object at an index, or DISP_E_BADINDEX.</summary>
+        protected static int ItemAt<T>(List<T> items, int index, out IntPtr item) where T : ComObject
+        {
+            item = index >= 0 && index < items.Count ? items[index].Pointer : IntPtr.Zero;
+            return item == IntPtr.Zero ? DISP_E_BADINDEX : 0;
+        }
 
         public IntPtr Pointer
         {

@@ -93,11 +93,7 @@ namespace XidStub
         public DevicesList() : base(typeof(IXID_DevicesList))
         {
             Serve("get_Count", new ShortOut((IntPtr self, out short count) => { count = (short)Items.Count; return 0; }));
-            Serve("get_Item", new ShortIndex((IntPtr self, short index, out IntPtr item) =>
-            {
-                item = index >= 0 && index < Items.Count ? Items[index].Pointer : IntPtr.Zero;
-                return item == IntPtr.Zero ? DISP_E_BADINDEX : 0;
-            }));
+            Serve("get_Item", new ShortIndex((IntPtr self, short index, out IntPtr item) => ItemAt(Items, index, out item)));
             Serve("GetEnumerator", new PointerOut((IntPtr self, out IntPtr enumerator) => { enumerator = new Enumerator(Items).Pointer; return 0; }));
         }
     }
@@ -122,11 +118,7 @@ namespace XidStub
         public TagsList() : base(typeof(IXID_TagsList))
         {
             Serve("get_Count", new IntOut((IntPtr self, out int count) => { count = Items.Count; return 0; }));
-            Serve("get_Item", new IntIndex((IntPtr self, int index, out IntPtr item) =>
-            {
-                item = index >= 0 && index < Items.Count ? Items[index].Pointer : IntPtr.Zero;
-                return item == IntPtr.Zero ? DISP_E_BADINDEX : 0;
-            }));
+            Serve("get_Item", new IntIndex((IntPtr self, int index, out IntPtr item) => ItemAt(Items, index, out item)));
         }
     }
 
