@@ -1231,7 +1231,7 @@ namespace XID_DesignerLib
         public int cy;
     }
 
-    [StructLayout(LayoutKind.Sequential, Pack = 4)]
+    [StructLayout(LayoutKind.Sequential)]
     public struct tagMSG
     {
         public IntPtr hwnd;
@@ -1242,7 +1242,7 @@ namespace XID_DesignerLib
         public tagPOINT pt;
     }
 
-    [StructLayout(LayoutKind.Sequential, Pack = 4)]
+    [StructLayout(LayoutKind.Sequential)]
     public struct tagPROPPAGEINFO
     {
         public uint cb;
