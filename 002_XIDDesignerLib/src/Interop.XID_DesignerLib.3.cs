@@ -41,20 +41,19 @@ namespace XID_DesignerLib
     public class XID_Std_EPCFuncsClass : IXID_Std_EPCFuncs, XID_Std_EPCFuncs
     {
         /// <summary>
-        /// TypeLibFunc 0x40 is FHidden. The member is hidden from browsers, but it can still be
-        /// called.
+        /// FHidden hides the member from browsers, but it can still be called.
         /// </summary>
-        [DispId(0x60070016), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc((short) 0x40)]
+        [DispId(0x60070016), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_WriteBlock();
-        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc((short) 0x40), DispId(0x6007001B)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc(TypeLibFuncFlags.FHidden), DispId(0x6007001B)]
         public virtual extern void do_Destroy();
-        [TypeLibFunc((short) 0x40), DispId(0x60070011), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden), DispId(0x60070011), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern void do_Anticollision();
         /// <summary>
         /// BStr marshalling turns the returned COM string into a managed string. A null BSTR comes
         /// back as null.
         /// </summary>
-        [SpecialName, MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x6007000F), TypeLibFunc((short) 0x40)]
+        [SpecialName, MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x6007000F), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         [return: MarshalAs(UnmanagedType.BStr)]
         public virtual extern string get_out_EPCs([In] short TimeSlotIndex);
         /// <summary>
@@ -62,7 +61,7 @@ namespace XID_DesignerLib
         /// indexed property. The SpecialName get_/set_ prefixes are how the runtime maps them. Keep
         /// both accessors on the same DispId, or late-bound callers will see two unrelated members.
         /// </summary>
-        [SpecialName, MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x6007000F), TypeLibFunc((short) 0x40)]
+        [SpecialName, MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x6007000F), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void set_out_EPCs([In] short TimeSlotIndex, [MarshalAs(UnmanagedType.BStr), In] string pVal);
     }
 
@@ -73,46 +72,46 @@ namespace XID_DesignerLib
         /// The ID for a given time slot is read through this indexed property. The shown code does
         /// not prove that it holds data only after do_Anticollision.
         /// </summary>
-        [TypeLibFunc((short) 0x40), SpecialName, MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x60070013)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden), SpecialName, MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x60070013)]
         [return: MarshalAs(UnmanagedType.BStr)]
         public virtual extern string get_out_IDs([In] short TimeSlotIndex);
-        [TypeLibFunc((short) 0x40), SpecialName, DispId(0x60070013), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden), SpecialName, DispId(0x60070013), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern void set_out_IDs([In] short TimeSlotIndex, [MarshalAs(UnmanagedType.BStr), In] string pVal);
-        [TypeLibFunc((short) 0x40), DispId(0x60070015), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden), DispId(0x60070015), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern void do_Anticollision();
         /// <summary>
         /// Text and hex views of block contents are separate indexed properties with their own
         /// DispIds. They are not two encodings of one member.
         /// </summary>
-        [DispId(0x6007001A), SpecialName, MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc((short) 0x40)]
+        [DispId(0x6007001A), SpecialName, MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         [return: MarshalAs(UnmanagedType.BStr)]
         public virtual extern string get_out_BlocksAsTextString([In] short TimeSlotIndex);
-        [DispId(0x6007001A), SpecialName, MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc((short) 0x40)]
+        [DispId(0x6007001A), SpecialName, MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void set_out_BlocksAsTextString([In] short TimeSlotIndex, [MarshalAs(UnmanagedType.BStr), In] string pVal);
-        [DispId(0x6007001C), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc((short) 0x40), SpecialName]
+        [DispId(0x6007001C), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc(TypeLibFuncFlags.FHidden), SpecialName]
         [return: MarshalAs(UnmanagedType.BStr)]
         public virtual extern string get_out_BlocksAsHexString([In] short TimeSlotIndex);
-        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x6007001C), TypeLibFunc((short) 0x40), SpecialName]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x6007001C), TypeLibFunc(TypeLibFuncFlags.FHidden), SpecialName]
         public virtual extern void set_out_BlocksAsHexString([In] short TimeSlotIndex, [In, MarshalAs(UnmanagedType.BStr)] string pVal);
-        [TypeLibFunc((short) 0x40), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x6007001E)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x6007001E)]
         public virtual extern void do_ReadSelected();
-        [DispId(0x6007001F), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc((short) 0x40)]
+        [DispId(0x6007001F), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_ReadUnselected();
         /// <summary>
         /// This is an indexed boolean property keyed by time slot. The bool is marshalled with the
         /// runtime's default for this interface. Changing its MarshalAs changes the wire value.
         /// </summary>
-        [TypeLibFunc((short) 0x40), DispId(0x60070020), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), SpecialName]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden), DispId(0x60070020), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), SpecialName]
         public virtual extern bool get_in_SelectTimeSlot([In] short TimeSlotIndex);
-        [DispId(0x60070020), TypeLibFunc((short) 0x40), SpecialName, MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        [DispId(0x60070020), TypeLibFunc(TypeLibFuncFlags.FHidden), SpecialName, MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern void set_in_SelectTimeSlot([In] short TimeSlotIndex, [In] bool pVal);
-        [TypeLibFunc((short) 0x40), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x60070026)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x60070026)]
         public virtual extern void do_WriteBlock();
-        [TypeLibFunc((short) 0x40), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x60070027)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x60070027)]
         public virtual extern void do_EAS();
-        [TypeLibFunc((short) 0x40), DispId(0x60070028), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden), DispId(0x60070028), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern void do_ResetQuietBit();
-        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x60070029), TypeLibFunc((short) 0x40)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x60070029), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_Halt();
     }
 
@@ -123,13 +122,13 @@ namespace XID_DesignerLib
     [ClassInterface(ClassInterfaceType.None), TypeLibType(TypeLibTypeFlags.FCanCreate), Guid("75B8C192-D3D2-4FF0-B12E-6D3EE36993F7"), ComImport]
     public class XID_Std_ICodeSLIFuncsClass : IXID_Std_ICodeSLIFuncs, XID_Std_ICodeSLIFuncs
     {
-        [DispId(0x6007000B), TypeLibFunc((short) 0x40), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        [DispId(0x6007000B), TypeLibFunc(TypeLibFuncFlags.FHidden), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern void do_SetEAS();
-        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x6007000C), TypeLibFunc((short) 0x40)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x6007000C), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_ResetEAS();
-        [DispId(0x6007000D), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc((short) 0x40)]
+        [DispId(0x6007000D), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_LockEAS();
-        [DispId(0x60070010), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc((short) 0x40)]
+        [DispId(0x60070010), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_EASAlarm();
     }
 
@@ -140,16 +139,16 @@ namespace XID_DesignerLib
     [ComImport, Guid("7BF777B3-372D-42C0-8E13-99ECBF158D0B"), TypeLibType(TypeLibTypeFlags.FCanCreate), ClassInterface(ClassInterfaceType.None)]
     public class XID_Std_ICodeUIDFuncsClass : IXID_Std_ICodeUIDFuncs, XID_Std_ICodeUIDFuncs
     {
-        [TypeLibFunc((short) 0x40), SpecialName, MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x6007000D)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden), SpecialName, MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x6007000D)]
         [return: MarshalAs(UnmanagedType.BStr)]
         public virtual extern string get_out_EPCs([In] short TimeSlotIndex);
-        [DispId(0x6007000D), SpecialName, MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc((short) 0x40)]
+        [DispId(0x6007000D), SpecialName, MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void set_out_EPCs([In] short TimeSlotIndex, [In, MarshalAs(UnmanagedType.BStr)] string pVal);
-        [DispId(0x6007000F), TypeLibFunc((short) 0x40), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        [DispId(0x6007000F), TypeLibFunc(TypeLibFuncFlags.FHidden), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern void do_Anticollision();
-        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc((short) 0x40), DispId(0x60070014)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc(TypeLibFuncFlags.FHidden), DispId(0x60070014)]
         public virtual extern void do_WriteBlock();
-        [DispId(0x60070019), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc((short) 0x40)]
+        [DispId(0x60070019), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_Destroy();
     }
 
@@ -160,11 +159,11 @@ namespace XID_DesignerLib
         /// The ISO 14443 A and B classes both declare do_ActivateIdle, do_Halt and do_WakeUp, each
         /// with its own DispId. They are separate interfaces, not shared members.
         /// </summary>
-        [DispId(0x60070007), TypeLibFunc((short) 0x40), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        [DispId(0x60070007), TypeLibFunc(TypeLibFuncFlags.FHidden), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern void do_ActivateIdle();
-        [TypeLibFunc((short) 0x40), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x60070008)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x60070008)]
         public virtual extern void do_Halt();
-        [TypeLibFunc((short) 0x40), DispId(0x6007000B), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden), DispId(0x6007000B), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern void do_WakeUp();
     }
 
@@ -175,13 +174,13 @@ namespace XID_DesignerLib
         /// This DispId equals one used in XID_Std_ISO15693FuncsClass. DispIds only need to be
         /// unique within one interface.
         /// </summary>
-        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc((short) 0x40), DispId(0x6007001D)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc(TypeLibFuncFlags.FHidden), DispId(0x6007001D)]
         public virtual extern void do_ActivateIdle();
-        [DispId(0x6007002A), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc((short) 0x40)]
+        [DispId(0x6007002A), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_Attrib();
-        [TypeLibFunc((short) 0x40), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x6007002B)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x6007002B)]
         public virtual extern void do_Halt();
-        [DispId(0x6007002C), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc((short) 0x40)]
+        [DispId(0x6007002C), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_WakeUp();
     }
 
@@ -193,58 +192,58 @@ namespace XID_DesignerLib
         /// signature must keep the type library's parameter type. Widening or narrowing it changes
         /// the marshalled argument and breaks the call.
         /// </summary>
-        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc((short) 0x40), SpecialName, DispId(0x6007001D)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc(TypeLibFuncFlags.FHidden), SpecialName, DispId(0x6007001D)]
         [return: MarshalAs(UnmanagedType.BStr)]
         public virtual extern string get_out_UIDs([In] byte TimeSlotIndex);
-        [DispId(0x6007001D), SpecialName, TypeLibFunc((short) 0x40), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        [DispId(0x6007001D), SpecialName, TypeLibFunc(TypeLibFuncFlags.FHidden), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern void set_out_UIDs([In] byte TimeSlotIndex, [In, MarshalAs(UnmanagedType.BStr)] string pVal);
         /// <summary>
         /// The block properties are indexed by block number, not by time slot. The index is one
         /// byte, so 0 to 255.
         /// </summary>
-        [SpecialName, TypeLibFunc((short) 0x40), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x6007002F)]
+        [SpecialName, TypeLibFunc(TypeLibFuncFlags.FHidden), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x6007002F)]
         [return: MarshalAs(UnmanagedType.BStr)]
         public virtual extern string get_in_BlocksAsHexStrings([In] byte BlockIndex);
-        [DispId(0x6007002F), SpecialName, TypeLibFunc((short) 0x40), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        [DispId(0x6007002F), SpecialName, TypeLibFunc(TypeLibFuncFlags.FHidden), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern void set_in_BlocksAsHexStrings([In] byte BlockIndex, [MarshalAs(UnmanagedType.BStr), In] string pVal);
-        [DispId(0x60070031), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc((short) 0x40), SpecialName]
+        [DispId(0x60070031), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc(TypeLibFuncFlags.FHidden), SpecialName]
         [return: MarshalAs(UnmanagedType.BStr)]
         public virtual extern string get_in_BlocksAsTextStrings([In] byte BlockIndex);
-        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc((short) 0x40), SpecialName, DispId(0x60070031)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc(TypeLibFuncFlags.FHidden), SpecialName, DispId(0x60070031)]
         public virtual extern void set_in_BlocksAsTextStrings([In] byte BlockIndex, [In, MarshalAs(UnmanagedType.BStr)] string pVal);
         /// <summary>
         /// The command DispIds start well above the property DispIds. Reordering the declarations
         /// is harmless, but renumbering breaks late binding.
         /// </summary>
-        [DispId(0x6007004B), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc((short) 0x40)]
+        [DispId(0x6007004B), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_Anticollision();
-        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc((short) 0x40), DispId(0x6007004C)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc(TypeLibFuncFlags.FHidden), DispId(0x6007004C)]
         public virtual extern void do_Select();
-        [TypeLibFunc((short) 0x40), DispId(0x6007004D), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden), DispId(0x6007004D), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern void do_ReadBlock();
-        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x6007004E), TypeLibFunc((short) 0x40)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x6007004E), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_ReadBlocks();
-        [TypeLibFunc((short) 0x40), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x6007004F)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x6007004F)]
         public virtual extern void do_WriteBlock();
-        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc((short) 0x40), DispId(0x60070050)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc(TypeLibFuncFlags.FHidden), DispId(0x60070050)]
         public virtual extern void do_WriteBlocks();
-        [DispId(0x60070051), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc((short) 0x40)]
+        [DispId(0x60070051), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_LockBlock();
-        [TypeLibFunc((short) 0x40), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x60070052)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x60070052)]
         public virtual extern void do_WriteAFI();
-        [DispId(0x60070053), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc((short) 0x40)]
+        [DispId(0x60070053), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_LockAFI();
-        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc((short) 0x40), DispId(0x60070054)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc(TypeLibFuncFlags.FHidden), DispId(0x60070054)]
         public virtual extern void do_WriteDSFID();
-        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc((short) 0x40), DispId(0x60070055)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc(TypeLibFuncFlags.FHidden), DispId(0x60070055)]
         public virtual extern void do_LockDSFID();
-        [TypeLibFunc((short) 0x40), DispId(0x60070056), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden), DispId(0x60070056), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern void do_GetSystemInfo();
-        [TypeLibFunc((short) 0x40), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x60070057)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x60070057)]
         public virtual extern void do_GetBlocksSecurities();
-        [TypeLibFunc((short) 0x40), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x60070058)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x60070058)]
         public virtual extern void do_StayQuiet();
-        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x60070059), TypeLibFunc((short) 0x40)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x60070059), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_ResetToReady();
     }
 

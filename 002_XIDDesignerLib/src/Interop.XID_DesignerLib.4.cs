@@ -17,67 +17,67 @@ namespace XID_DesignerLib
 
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1610743838)]
-        [TypeLibFunc(((short)(64)))]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_Authenticate();
 
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1610743841)]
-        [TypeLibFunc(((short)(64)))]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_LoadKey();
 
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1610743844)]
-        [TypeLibFunc(((short)(64)))]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_GenerateKey();
 
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1610743847)]
-        [TypeLibFunc(((short)(64)))]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_CodeKey();
 
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1610743854)]
-        [TypeLibFunc(((short)(64)))]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_ReadBlock();
 
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1610743859)]
-        [TypeLibFunc(((short)(64)))]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_WriteBlock();
 
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1610743867)]
-        [TypeLibFunc(((short)(64)))]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_ReadTrailer();
 
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1610743875)]
-        [TypeLibFunc(((short)(64)))]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_WriteTrailer();
 
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1610743880)]
-        [TypeLibFunc(((short)(64)))]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_ReadValue();
 
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1610743885)]
-        [TypeLibFunc(((short)(64)))]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_WriteValue();
 
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1610743892)]
-        [TypeLibFunc(((short)(64)))]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_IncrementValue();
 
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1610743895)]
-        [TypeLibFunc(((short)(64)))]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_DecrementValue();
 
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1610743896)]
-        [TypeLibFunc(((short)(64)))]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_CopyValue();
     }
 
@@ -94,42 +94,42 @@ namespace XID_DesignerLib
 
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1610743820)]
-        [TypeLibFunc(((short)(64)))]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_ReadPages();
 
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1610743821)]
-        [TypeLibFunc(((short)(64)))]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_ReadAllPages();
 
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1610743825)]
-        [TypeLibFunc(((short)(64)))]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_WritePage();
 
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1610743826)]
-        [TypeLibFunc(((short)(64)))]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_WriteAllPages();
 
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1610743827)]
-        [TypeLibFunc(((short)(64)))]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_ReadLock();
 
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1610743828)]
-        [TypeLibFunc(((short)(64)))]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_WriteLock();
 
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1610743829)]
-        [TypeLibFunc(((short)(64)))]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_ReadOTP();
 
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1610743830)]
-        [TypeLibFunc(((short)(64)))]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void do_WriteOTP();
     }
 
@@ -251,13 +251,13 @@ namespace XID_DesignerLib
         public virtual extern void SetHexStringToAllTags([In()] [MarshalAs(UnmanagedType.BStr)] string HexString);
 
         /// <summary>
-        /// TypeLibFunc 1 is FRestricted and DispId -4 is DISPID_NEWENUM, the standard slot for a
-        /// COM collection's enumerator. The custom marshaler wraps the returned IEnumVARIANT as a
-        /// managed IEnumerator. Both the marshaler's assembly-qualified name and its version must
-        /// resolve at runtime, or enumeration fails.
+        /// DispId -4 is DISPID_NEWENUM, the standard slot for a COM collection's enumerator, and
+        /// FRestricted keeps macro languages from calling it. The custom marshaler wraps the
+        /// returned IEnumVARIANT as a managed IEnumerator. Both the marshaler's assembly-qualified
+        /// name and its version must resolve at runtime, or enumeration fails.
         /// </summary>
         [MethodImpl(MethodImplOptions.InternalCall)]
-        [TypeLibFunc(((short)(1)))]
+        [TypeLibFunc(TypeLibFuncFlags.FRestricted)]
         [DispId(-4)]
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType = "System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, " +
             "CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50" +

@@ -14,12 +14,12 @@ namespace XID_DesignerLib {
         
         /// <summary>
         /// The DispId has to match the type library entry, because late-bound callers dispatch by
-        /// this number rather than by name. TypeLibFunc flag 64 marks the function as hidden from
-        /// browsers, but it can still be called.
+        /// this number rather than by name. FHidden hides the function from browsers, but it can
+        /// still be called.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(0x60020005)]
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        [System.Runtime.InteropServices.TypeLibFuncAttribute(((short)(64)))]
+        [System.Runtime.InteropServices.TypeLibFuncAttribute(System.Runtime.InteropServices.TypeLibFuncFlags.FHidden)]
         public virtual extern void do_ReadBuffer();
         
         /// <summary>
@@ -28,22 +28,22 @@ namespace XID_DesignerLib {
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(0x60020006)]
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        [System.Runtime.InteropServices.TypeLibFuncAttribute(((short)(64)))]
+        [System.Runtime.InteropServices.TypeLibFuncAttribute(System.Runtime.InteropServices.TypeLibFuncFlags.FHidden)]
         public virtual extern void do_ReadDataBufferInfo();
         
         [System.Runtime.InteropServices.DispIdAttribute(0x60020007)]
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        [System.Runtime.InteropServices.TypeLibFuncAttribute(((short)(64)))]
+        [System.Runtime.InteropServices.TypeLibFuncAttribute(System.Runtime.InteropServices.TypeLibFuncFlags.FHidden)]
         public virtual extern void do_ClearDataBuffer();
         
         [System.Runtime.InteropServices.DispIdAttribute(0x60020008)]
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        [System.Runtime.InteropServices.TypeLibFuncAttribute(((short)(64)))]
+        [System.Runtime.InteropServices.TypeLibFuncAttribute(System.Runtime.InteropServices.TypeLibFuncFlags.FHidden)]
         public virtual extern void do_InitBuffer();
         
         [System.Runtime.InteropServices.DispIdAttribute(0x60020009)]
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        [System.Runtime.InteropServices.TypeLibFuncAttribute(((short)(64)))]
+        [System.Runtime.InteropServices.TypeLibFuncAttribute(System.Runtime.InteropServices.TypeLibFuncFlags.FHidden)]
         public virtual extern void do_SystemReset();
     }
     
