@@ -4,7 +4,6 @@ namespace XID_DesignerLib
 {
     using System.Runtime.InteropServices;
     using System.Runtime.CompilerServices;
-    using ComTypes = System.Runtime.InteropServices.ComTypes;
     using System;
     using System.Collections;
     
