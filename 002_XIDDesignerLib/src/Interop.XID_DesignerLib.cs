@@ -162,19 +162,19 @@ namespace XID_DesignerLib {
         /// COM source fires whether or not anyone is listening.
         /// </summary>
         public void OnActivateISO14443A(string param1) {
-            if ((this.m_OnActivateISO14443ADelegate != null)) {
+            if (this.m_OnActivateISO14443ADelegate != null) {
                 this.m_OnActivateISO14443ADelegate(param1);
             }
         }
         
         public void OnActivateISO14443B(string param1) {
-            if ((this.m_OnActivateISO14443BDelegate != null)) {
+            if (this.m_OnActivateISO14443BDelegate != null) {
                 this.m_OnActivateISO14443BDelegate(param1);
             }
         }
         
         public void OnActivateISO15693(string param1) {
-            if ((this.m_OnActivateISO15693Delegate != null)) {
+            if (this.m_OnActivateISO15693Delegate != null) {
                 this.m_OnActivateISO15693Delegate(param1);
             }
         }
@@ -227,37 +227,37 @@ namespace XID_DesignerLib {
         /// The tag list and flag are handed on unchanged. The sink does not check or copy them.
         /// </summary>
         public void OnTagEvent(XID_TagsList param1, bool param2) {
-            if ((this.m_OnTagEventDelegate != null)) {
+            if (this.m_OnTagEventDelegate != null) {
                 this.m_OnTagEventDelegate(param1, param2);
             }
         }
         
         public void OnSessionPaused() {
-            if ((this.m_OnSessionPausedDelegate != null)) {
+            if (this.m_OnSessionPausedDelegate != null) {
                 this.m_OnSessionPausedDelegate();
             }
         }
         
         public void OnSessionStopped() {
-            if ((this.m_OnSessionStoppedDelegate != null)) {
+            if (this.m_OnSessionStoppedDelegate != null) {
                 this.m_OnSessionStoppedDelegate();
             }
         }
         
         public void OnActivateISO14443A(string param1) {
-            if ((this.m_OnActivateISO14443ADelegate != null)) {
+            if (this.m_OnActivateISO14443ADelegate != null) {
                 this.m_OnActivateISO14443ADelegate(param1);
             }
         }
         
         public void OnActivateISO14443B(string param1) {
-            if ((this.m_OnActivateISO14443BDelegate != null)) {
+            if (this.m_OnActivateISO14443BDelegate != null) {
                 this.m_OnActivateISO14443BDelegate(param1);
             }
         }
         
         public void OnActivateISO15693(string param1) {
-            if ((this.m_OnActivateISO15693Delegate != null)) {
+            if (this.m_OnActivateISO15693Delegate != null) {
                 this.m_OnActivateISO15693Delegate(param1);
             }
         }
