@@ -104,7 +104,7 @@ namespace XidStub
                 for (; n < count && rest.Count > 0; n++)
                 {
                     IntPtr variant = variants + n * (8 + 2 * IntPtr.Size);
-                    Marshal.WriteInt16(variant, 9); // VT_DISPATCH
+                    Marshal.WriteInt16(variant, (short)VarEnum.VT_DISPATCH);
                     Marshal.WriteIntPtr(variant, 8, rest.Dequeue().Pointer);
                 }
                 if (fetched != IntPtr.Zero)
